@@ -17,10 +17,10 @@ Public Class Form1
             Next
             Controls.Add(box)
         Next
-        Dim text As New RichTextBox With {.Name = "RichTextBox1", .Location = New Point(12, 272), .Size = New Size(770, 150)}
-        text.DataBindings.Add(New Binding("Text", My.MySettings.Default, "RichTextBox1", True, DataSourceUpdateMode.OnPropertyChanged))
-        Controls.Add(text)
+        Dim textBox As New RichTextBox With {.Name = "RichTextBox1", .Location = New Point(12, 272), .Size = New Size(770, 150)}
+        textBox.DataBindings.Add(New Binding("Text", My.MySettings.Default, "RichTextBox1", True, DataSourceUpdateMode.OnPropertyChanged))
+        Controls.Add(textBox)
         ClientSize = New Size(794, 434)
-        Me.Text = "Form1"
+        Text = "Form1"
     End Sub
 End Class
