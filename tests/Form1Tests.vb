@@ -3,9 +3,8 @@ Public Class Form1Tests
     ' My.Application is one per thread, and My.MySettings.Default hooks the Shutdown of the first thread that reads it,
     ' so every start of the program and every read of My.Settings runs on this one thread, as in the program.
     Private Shared ReadOnly work As New BlockingCollection(Of Action)
-    Private Shared ReadOnly programThread As Thread = StartProgramThread()
 
-    Private Shared Function StartProgramThread() As Thread
+    Shared Sub New()
         Dim thread As New Thread(Sub()
                                      For Each item As Action In work.GetConsumingEnumerable()
                                          item()
@@ -13,8 +12,7 @@ Public Class Form1Tests
                                  End Sub) With {.IsBackground = True}
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
-        Return thread
-    End Function
+    End Sub
 
     Private Shared Function OnProgramThread(action As Action) As Task
         Dim done As New TaskCompletionSource(Of Object)
